@@ -1,0 +1,4 @@
+Partial Public Class frmLoadout
+    Inherits System.Windows.Forms.Form
+
+End Class
