@@ -196,6 +196,8 @@ Public Class SpriteClass
         ReDim Preserve p(2)
         gfx.SmoothingMode = Drawing2D.SmoothingMode.HighSpeed
         gfx.DrawImage(a, p)
+        gfx.Dispose()
+        a.Dispose()
         'now the sprite is the rotated bit map img
         img = rotated_bm
         updateRect()
