@@ -1,4 +1,0 @@
-Partial Public Class frmLoadout
-    Inherits System.Windows.Forms.Form
-
-End Class
