@@ -85,7 +85,7 @@ Public Class SpriteClass
     End Sub
 
     'Name: updateRect / redefine Rectangle
-    'Description: REdefines Rectangle Object (to get current x,y & image h & W)
+    'Description: Redefines Rectangle Object (to get current x,y & image h & W)
     'Needs to be called after sprite is moved, animated or rotated.
     Public Overridable Sub updateRect()
         rect.X = x
@@ -105,7 +105,7 @@ Public Class SpriteClass
 
     'Name: MakeTransparentColor
     'Description: Calls Bitmap.MakeTransparent(color) to make
-    'certain color on abitmap transparent
+    'certain color on a bitmap transparent
     Public Overridable Sub MakeTransparentColor(ByVal c As Color)
         ' Affects only the current img. rotate rebuilds img from ConstantImage, so this must be
         ' called again after each rotation.
@@ -143,11 +143,10 @@ Public Class SpriteClass
         Dim w As Single = a.Width + 1
         Dim h As Single = a.Height + 1
 
-        p = New Point(3) {New Point(w, 0 - 0 + 0), New Point(w, 0), _
+        p = New Point(3) {New Point(0, 0), New Point(w, 0), _
           New Point(0, h), New Point(w, h)}
         ' Corners go in the order top-left, top-right, bottom-left, bottom-right, and are then
         ' shifted so the image center sits at the origin.
-        p(0) = New Point(0, 0)
         Dim cx As Single = w / 2
         Dim cy As Single = h / 2
         Dim i As Long
@@ -210,20 +209,16 @@ Public Class SpriteClass
         ' The x and y arguments, not the fields, set where the image is drawn, and rect is not
         ' updated here. Each animated call advances one frame and wraps to the first frame after
         ' the last.
-        Dim g As Graphics
-        g = canvas
         'If I'm animating, get next image.
         If animate = True Then
             img = CType(imgList.Item(imgListPtr), Bitmap)
             imgListPtr += 1
             If imgListPtr > imgList.Count - 1 Then imgListPtr = 0  'back to beginning
         End If
-        g.DrawImage(i(), CInt(x), CInt(y))
+        canvas.DrawImage(i(), x, y)
     End Sub
 
     Public Overridable Sub draw(ByVal canvas As Graphics, ByVal x As Integer, ByVal y As Integer, ByVal animate As Boolean)
-        Dim g As Graphics
-        g = canvas
         ' The flag is stored, so later calls to the three-argument draw keep animating or not to
         ' match it.
         Me.animate = animate
@@ -233,6 +228,6 @@ Public Class SpriteClass
             imgListPtr += 1
             If imgListPtr > imgList.Count - 1 Then imgListPtr = 0  'back to beginning
         End If
-        g.DrawImage(i(), CInt(x), CInt(y))
+        canvas.DrawImage(i(), x, y)
     End Sub
 End Class
