@@ -21,19 +21,16 @@ Public Class PriorityList
         MyBase.New()
     End Sub
 
-    'Bascially, does an insertion sort based on the time
+    'Basically, does an insertion sort based on the time
     Public Sub PriorityAdd(ByVal EvtItem As EventItem)
         ' Keeps the list in ascending time order, so index 0 holds the earliest event, as long as
         ' items go in only through this method.
         Dim index As Integer
         Dim lastEvt As EventItem
-        Dim nextEvt As EventItem
-
-        nextEvt = EvtItem
 
         'there is no element, just add
         If Count = 0 Then
-            Me.Add(nextEvt)
+            Me.Add(EvtItem)
             Exit Sub
         End If
 
@@ -41,13 +38,13 @@ Public Class PriorityList
         lastEvt = CType(Me.Item(Count - 1), EventItem)
         ' An event whose time equals the last one's is appended, so such ties keep arrival order,
         ' and the common in-order case skips the search.
-        If nextEvt.time >= lastEvt.time Then
+        If EvtItem.time >= lastEvt.time Then
             'add at end of list if greater or equal to last element
-            Me.Add(nextEvt)
+            Me.Add(EvtItem)
         Else
             'Insert using binary search
-            index = Me.binSearch(nextEvt.time)
-            Me.Insert(index, nextEvt)
+            index = Me.binSearch(EvtItem.time)
+            Me.Insert(index, EvtItem)
         End If
     End Sub
 
